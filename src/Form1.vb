@@ -132,7 +132,7 @@ Public Class Form1
 	''' </summary>
 	Public Function SetEnable(ByVal setStr As String)
 		On Error GoTo lp
-		Dim f1 As New Form1
+		Dim f1 As Form1 = Me
 		If Mid(setStr, 1, 1) = "1" Then f1.Menu7.Enabled = True
 		If Mid(setStr, 2, 1) = "1" Then f1.Menu10.Enabled = True
 		If Mid(setStr, 3, 1) = "1" Then f1.Menu11.Enabled = True
