@@ -10,7 +10,7 @@ Public Class RecordForm
 
     Friend WithEvents DataGrid1 As New DataGrid
     Friend WithEvents BtSave As New Button
-    Friend Table As New DataTable
+    Friend Table As DataTable
     Dim Adapter As OleDbDataAdapter
 
     Public Sub New(ByVal tableName As String, ByVal title As String)
@@ -19,7 +19,6 @@ Public Class RecordForm
         Dim builder As New OleDbCommandBuilder(Adapter)
 
         DataGrid1.Dock = DockStyle.Fill
-        DataGrid1.DataSource = Table
         BtSave.Dock = DockStyle.Bottom
         BtSave.Text = "保存"
         Me.BackColor = System.Drawing.Color.LightGray
@@ -30,7 +29,14 @@ Public Class RecordForm
     End Sub
 
     Private Sub RecordForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        FillTable()
+    End Sub
+
+    ''' <summary>Lists the table's rows in the grid, read anew from the database.</summary>
+    Private Sub FillTable()
+        Table = New DataTable
         Adapter.Fill(Table)
+        DataGrid1.DataSource = Table
     End Sub
 
     Private Sub BtSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtSave.Click
@@ -38,8 +44,6 @@ Public Class RecordForm
         Me.BindingContext(Table).EndCurrentEdit()
         Adapter.Update(Table)
         ' Filled anew, so that added rows show the keys the database gave them.
-        Table = New DataTable
-        Adapter.Fill(Table)
-        DataGrid1.DataSource = Table
+        FillTable()
     End Sub
 End Class
