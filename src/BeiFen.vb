@@ -22,9 +22,8 @@ Public Class BeiFen
         ' Month-day-year without zero padding, so each day maps to one file name and a second
         ' backup on the same day overwrites the first.
         riqi = Today.Month & "-" & Today.Day & "-" & Today.Year
-        ' The source is resolved against the current directory, not the startup folder that
-        ' restore writes to.
-        File.Copy("Hospital.MDB", ComboBox1.Text & "/Hospital" & riqi & ".MDB", True)
+        ' The source is the startup folder's database, the one restore writes to.
+        File.Copy(Application.StartupPath & "/Hospital.MDB", ComboBox1.Text & "/Hospital" & riqi & ".MDB", True)
 
     End Sub
 
@@ -54,7 +53,11 @@ Public Class BeiFen
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Overwrites the live database in the startup folder with the chosen file.
-        File.Copy(ComboBox2.Text, Application.StartupPath & "/Hospital.MDB", True)
+        If ComboBox2.Text = "" Then
+            MsgBox("请选择数据源。", 0, "还原")
+        Else
+            File.Copy(ComboBox2.Text, Application.StartupPath & "/Hospital.MDB", True)
+        End If
     End Sub
 
     Private Sub ComboBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.Click

@@ -106,8 +106,11 @@ Public Class Form1
 		Application.Exit()
 	End Sub
 	Private Sub Menu14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu14.Click
-		' The path is fixed. Shell raises an error when no file exists there.
+		' The path is fixed. When no file exists there, a message says so.
+		On Error GoTo lp
 		Shell("E:\WINDOWS\system32\calc.exe")
+		Exit Sub
+lp:     MsgBox("找不到计算器。", 0, "计算器")
 	End Sub
 	Private Sub Menu18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu18.Click
 		f1 = New Help

@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Public Module StringIO
-    ' The program's database: Hospital.MDB in the current folder, the file BeiFen backs up.
-    Public Const ConnStr As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=Hospital.MDB"
+    ' The program's database: Hospital.MDB in the startup folder, the file BeiFen backs up.
+    Public ReadOnly ConnStr As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "/Hospital.MDB"
 
     '目的：替换字符串指定位置的一个字符
     '参数1：原字符串

@@ -76,6 +76,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub CalculatorRunsWhatIsAtTheFixedPath()
+        Assert.Equal({"计算器"}, Boxes(Sub() Main.Menu14.PerformClick()))
         ' Mono looks for the path as written, then runs it with slashes.
         Directory.CreateDirectory("E:/WINDOWS/system32")
         For Each calc In {"E:\WINDOWS\system32\calc.exe", "E:/WINDOWS/system32/calc.exe"}

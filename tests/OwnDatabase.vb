@@ -1,20 +1,21 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Each test runs in a folder of its own, with a new Hospital.MDB made from the schema, and the
-''' main window shown as the program shows it.
+''' Each test runs in a folder of its own, with a new Hospital.MDB made from the schema in the
+''' startup folder, and the main window shown as the program shows it.
 ''' </summary>
 Public MustInherit Class OwnDatabase
     Implements IDisposable
 
     Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Protected ReadOnly Main As New Form1
+    Protected ReadOnly Live As String = Path.Combine(Application.StartupPath, "Hospital.MDB")
 
     Public Sub New()
         Directory.CreateDirectory(Folder)
         Environment.CurrentDirectory = Folder
         Dim schema As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Hospital.sql")
-        Process.Start(New ProcessStartInfo("sh", "-c ""sqlite3 Hospital.MDB < '" & schema & "'""") With {.UseShellExecute = False}).WaitForExit()
+        Process.Start(New ProcessStartInfo("sh", "-c ""sqlite3 '" & Live & "' < '" & schema & "'""") With {.UseShellExecute = False}).WaitForExit()
         Main.Show()
     End Sub
 
@@ -42,5 +43,6 @@ Public MustInherit Class OwnDatabase
         Next
         Environment.CurrentDirectory = Path.GetTempPath()
         Directory.Delete(Folder, True)
+        File.Delete(Live)
     End Sub
 End Class

@@ -47,26 +47,25 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Public Sub BackupWritesTodaysCopyIntoTheChosenFolder()
+    Public Sub BackupWritesTodaysCopyOfTheStartupFoldersDatabaseIntoTheChosenFolder()
         Dim b As New BeiFen
         b.Show()
         b.ComboBox1.Text = Directory.CreateDirectory("Backup").FullName
         b.BtBeiFen.PerformClick()
-        Assert.Equal(File.ReadAllBytes("Hospital.MDB"), File.ReadAllBytes("Backup/Hospital" & Format(Today, "M-d-yyyy") & ".MDB"))
+        Assert.Equal(File.ReadAllBytes(Live), File.ReadAllBytes("Backup/Hospital" & Format(Today, "M-d-yyyy") & ".MDB"))
     End Sub
 
     <Fact>
     Public Sub RestoreCopiesTheChosenFileOverTheStartupFoldersDatabase()
-        Dim live As String = Path.Combine(Application.StartupPath, "Hospital.MDB")
         Dim b As New BeiFen
         b.Show()
+        ' With no file chosen, a message says so and the database stays.
+        Dim before As Byte() = File.ReadAllBytes(Live)
+        Assert.Equal({"还原"}, Boxes(Sub() b.Button2.PerformClick()))
+        Assert.Equal(before, File.ReadAllBytes(Live))
         File.WriteAllText("chosen.MDB", "chosen")
         b.ComboBox2.Text = Path.GetFullPath("chosen.MDB")
-        Try
-            b.Button2.PerformClick()
-            Assert.Equal("chosen", File.ReadAllText(live))
-        Finally
-            File.Delete(live)
-        End Try
+        b.Button2.PerformClick()
+        Assert.Equal("chosen", File.ReadAllText(Live))
     End Sub
 End Class
