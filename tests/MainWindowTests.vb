@@ -60,8 +60,8 @@ Public Class MainWindowTests
             click.Invoke(Main.ToolBar1, {New ToolBarButtonClickEventArgs(w.Item2)})
             Assert.Equal(w.Item3, TypeName(Opened()))
             If TypeOf Opened() Is RecordForm Then
-                Dim schema As String = File.ReadLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Hospital.sql")).First(Function(l) l.StartsWith("CREATE TABLE " & w.Item3 & " "))
-                Assert.Equal(schema.Split("("c)(1).Split(","c).Select(Function(c) c.Trim().Split(" "c)(0)), CType(Opened(), RecordForm).Table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName))
+                Dim table As String = File.ReadLines(Schema).First(Function(l) l.StartsWith("CREATE TABLE " & w.Item3 & " "))
+                Assert.Equal(table.Split("("c)(1).Split(","c).Select(Function(c) c.Trim().Split(" "c)(0)), CType(Opened(), RecordForm).Table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName))
             End If
         Next
     End Sub

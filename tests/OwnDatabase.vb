@@ -10,12 +10,12 @@ Public MustInherit Class OwnDatabase
     Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Protected ReadOnly Main As New Form1
     Protected ReadOnly Live As String = Path.Combine(Application.StartupPath, "Hospital.MDB")
+    Protected ReadOnly Schema As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Hospital.sql")
 
     Public Sub New()
         Directory.CreateDirectory(Folder)
         Environment.CurrentDirectory = Folder
-        Dim schema As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Hospital.sql")
-        Process.Start(New ProcessStartInfo("sh", "-c ""sqlite3 '" & Live & "' < '" & schema & "'""") With {.UseShellExecute = False}).WaitForExit()
+        Process.Start(New ProcessStartInfo("sh", "-c ""sqlite3 '" & Live & "' < '" & Schema & "'""") With {.UseShellExecute = False}).WaitForExit()
         Main.Show()
     End Sub
 
