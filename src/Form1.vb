@@ -120,7 +120,7 @@ lp:     MsgBox("找不到计算器。", 0, "计算器")
 		Dim f1 As New Form1
 	End Sub
 
-	Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu21.Click
+	Private Sub Menu21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu21.Click
 		f1 = New About
 		f1.Show()
 	End Sub
