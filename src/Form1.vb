@@ -135,22 +135,21 @@ lp:     MsgBox("找不到计算器。", 0, "计算器")
 	''' </summary>
 	Public Function SetEnable(ByVal setStr As String)
 		On Error GoTo lp
-		Dim f1 As Form1 = Me
-		If Mid(setStr, 1, 1) = "1" Then f1.Menu7.Enabled = True
-		If Mid(setStr, 2, 1) = "1" Then f1.Menu10.Enabled = True
-		If Mid(setStr, 3, 1) = "1" Then f1.Menu11.Enabled = True
+		If Mid(setStr, 1, 1) = "1" Then Menu7.Enabled = True
+		If Mid(setStr, 2, 1) = "1" Then Menu10.Enabled = True
+		If Mid(setStr, 3, 1) = "1" Then Menu11.Enabled = True
 		' This position is converted to a number. A string shorter than four characters, or a
 		' non-digit here, raises an error and shows the message; items enabled by earlier
 		' positions stay enabled.
-		If CDbl(Mid(setStr, 4, 1)) = 1 Then f1.Menu12.Enabled = True
-		If Mid(setStr, 5, 1) = "1" Then f1.Menu13.Enabled = True
-		If Mid(setStr, 6, 1) = "1" Then f1.Menu19.Enabled = True
-		If Mid(setStr, 7, 1) = "1" Then f1.Menu15.Enabled = True
+		If CDbl(Mid(setStr, 4, 1)) = 1 Then Menu12.Enabled = True
+		If Mid(setStr, 5, 1) = "1" Then Menu13.Enabled = True
+		If Mid(setStr, 6, 1) = "1" Then Menu19.Enabled = True
+		If Mid(setStr, 7, 1) = "1" Then Menu15.Enabled = True
 		' String order differs from menu numbering: position 8 is Menu20, 9 is Menu16 and 10 is
 		' Menu17.
-		If Mid(setStr, 8, 1) = "1" Then f1.Menu20.Enabled = True
-		If Mid(setStr, 9, 1) = "1" Then f1.Menu16.Enabled = True
-		If Mid(setStr, 10, 1) = "1" Then f1.Menu17.Enabled = True
+		If Mid(setStr, 8, 1) = "1" Then Menu20.Enabled = True
+		If Mid(setStr, 9, 1) = "1" Then Menu16.Enabled = True
+		If Mid(setStr, 10, 1) = "1" Then Menu17.Enabled = True
 		Exit Function
 lp:     MsgBox("不能读取权限。", 0, "登陆")
 	End Function
