@@ -8,10 +8,10 @@ Public Module StringIO
     '参数2：替换字符的位置
     '参数3：替换后的字符
     '返回：替换后的字符串
-    Public Function ReplacePos(ByVal Str1 As String, ByVal Pot As Short, ByVal Str2 As String) As String
+    Public Function ReplacePos(ByVal Str1 As String, ByVal Pos As Short, ByVal Str2 As String) As String
 
-        ' Pot is 1-based and must be 1..Length: ("abc", 2, "X") gives "aXc".
-        Return Left(Str1, Pot - 1) + Str2 + Right(Str1, Str1.Length - Pot)
+        ' Pos is 1-based and must be 1..Length: ("abc", 2, "X") gives "aXc".
+        Return Left(Str1, Pos - 1) + Str2 + Right(Str1, Str1.Length - Pos)
 
     End Function
 
